@@ -1,0 +1,33 @@
+Public Class Form1
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        HomeText.Text += "|順位|Pts|動画サムネイル|>|>|>||" & vbCrLf
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim rank As String = Lank.Text
+        Dim titleText As String = Title.Text
+        Dim vId As String = Id.Text
+        Dim watchTimeText As String = WatchTime.Text
+        Dim pointsText As String = Points.Text
+        Dim prerank As String = PreLank.Text
+        ' Drops the first two characters ("ab123" gives "123"); an ID under two characters throws
+        ' here, before any row is appended or any field cleared.
+        Dim baseId As String = vId.Remove(0, 2)
+
+        HomeText.Text += "|" & rank & "|" & pointsText & "|&image(http://tn-skr1.smilevideo.jp/smile?i=" & baseId & ")|動画名|>|>|" & titleText & "|" & vbCrLf
+        ' The "~" cells merge with the row above, so these three rows must stay together and in
+        ' order.
+        HomeText.Text += "|~|~|~|前回順位|" & prerank & "|動画ID|" & vId & "|" & vbCrLf
+        HomeText.Text += "|~|~|~|備考|>|>||" & vbCrLf
+
+
+        Lank.Text = ""
+        Title.Text = ""
+        Id.Text = ""
+        WatchTime.Text = ""
+        Points.Text = ""
+        PreLank.Text = ""
+
+    End Sub
+End Class
