@@ -11,9 +11,10 @@ Public Class Form1
         Dim watchTimeText As String = WatchTime.Text
         Dim pointsText As String = Points.Text
         Dim prerank As String = PreLank.Text
-        ' Drops the first two characters ("ab123" gives "123"); an ID under two characters throws
-        ' here, before any row is appended or any field cleared.
-        Dim baseId As String = vId.Remove(0, 2)
+        ' Drops the first two characters ("ab123" gives "123") for the image URL only; IDs of two or
+        ' fewer characters are used whole.
+        Dim baseId As String = vId
+        If baseId.Length > 2 Then baseId = baseId.Remove(0, 2)
 
         HomeText.Text += "|" & rank & "|" & pointsText & "|&image(http://tn-skr1.smilevideo.jp/smile?i=" & baseId & ")|動画名|>|>|" & titleText & "|" & vbCrLf
         ' The "~" cells merge with the row above, so these three rows must stay together and in
