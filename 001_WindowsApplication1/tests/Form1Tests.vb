@@ -1,0 +1,87 @@
+Public Class Form1Tests
+
+    Private Const Rows As String =
+        "|1|50|&image(http://tn-skr1.smilevideo.jp/smile?i=123)|動画名|>|>|題名|" & vbCrLf &
+        "|~|~|~|前回順位|2|動画ID|sm123|" & vbCrLf &
+        "|~|~|~|備考|>|>||" & vbCrLf
+
+    <Fact>
+    Public Sub Program_starts_with_its_tabbed_window()
+        AssertStartsWithWindows("フォーム", "ランキング")
+    End Sub
+
+    <Fact>
+    Public Sub Header_is_appended_on_yes_only()
+        Using form As Form1 = Opened()
+            Type(form, "HomeText", "x")
+            Click(form, "Button1", DialogResult.No)
+            Assert.Equal("x", Field(form, "HomeText").Text)
+            Click(form, "Button1", DialogResult.Yes)
+            Assert.Equal("x|順位|Pts|動画サムネイル|>|>|>||" & vbCrLf, Field(form, "HomeText").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Ranking_appends_three_rows_and_empties_its_fields()
+        Using form As Form1 = Opened()
+            Type(form, "Lank", "1", "Title", "題名", "Id", "sm123", "Points", "50", "PreLank", "2")
+            Click(form, "Button2")
+            Assert.Equal(Rows, Field(form, "HomeText").Text)
+            AssertEmpty(form, "Lank", "Title", "Id", "Points", "PreLank")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Ranking_uses_an_id_of_two_characters_whole()
+        Using form As Form1 = Opened()
+            Type(form, "Id", "ab")
+            Click(form, "Button2")
+            Assert.StartsWith("|||&image(http://tn-skr1.smilevideo.jp/smile?i=ab)|", Field(form, "HomeText").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Text_clear_on_either_tab_empties_the_text_on_yes_only()
+        Using form As Form1 = Opened()
+            For Each button As String In {"Button3", "Button4"}
+                Type(form, "HomeText", "x")
+                Click(form, button, DialogResult.No)
+                Assert.Equal("x", Field(form, "HomeText").Text)
+                Click(form, button, DialogResult.Yes)
+                Assert.Equal("", Field(form, "HomeText").Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Ranking_form_clear_empties_its_five_fields_on_yes_only()
+        Using form As Form1 = Opened()
+            Type(form, "Lank", "1", "Title", "題名", "Id", "sm123", "Points", "50", "PreLank", "2")
+            Click(form, "Button5", DialogResult.No)
+            Assert.Equal("sm123", Field(form, "Id").Text)
+            Click(form, "Button5", DialogResult.Yes)
+            AssertEmpty(form, "Lank", "Title", "Id", "Points", "PreLank")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Videos_append_one_row_and_empty_their_fields()
+        Using form As Form1 = Opened()
+            Type(form, "NumL", "1", "IdL", "sm1", "NumR", "2", "IdR", "sm2")
+            Click(form, "Button6")
+            Assert.Equal("|1|&nicovideo(sm1)|2|&nicovideo(sm2)|" & vbCrLf, Field(form, "HomeText").Text)
+            AssertEmpty(form, "NumL", "IdL", "NumR", "IdR")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Videos_form_clear_empties_its_four_fields_on_yes_only()
+        Using form As Form1 = Opened()
+            Type(form, "NumL", "1", "IdL", "sm1", "NumR", "2", "IdR", "sm2")
+            Click(form, "Button7", DialogResult.No)
+            Assert.Equal("sm2", Field(form, "IdR").Text)
+            Click(form, "Button7", DialogResult.Yes)
+            AssertEmpty(form, "NumL", "IdL", "NumR", "IdR")
+        End Using
+    End Sub
+End Class
