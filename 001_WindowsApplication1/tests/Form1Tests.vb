@@ -55,13 +55,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Ranking_form_clear_empties_its_five_fields_on_yes_only()
-        Using form As Form1 = Opened()
-            Type(form, "Lank", "1", "Title", "題名", "Id", "sm123", "Points", "50", "PreLank", "2")
-            Click(form, "Button5", DialogResult.No)
-            Assert.Equal("sm123", Field(form, "Id").Text)
-            Click(form, "Button5", DialogResult.Yes)
-            AssertEmpty(form, "Lank", "Title", "Id", "Points", "PreLank")
-        End Using
+        AssertFormClearAsksFirst("Button5", "Lank", "1", "Title", "題名", "Id", "sm123", "Points", "50", "PreLank", "2")
     End Sub
 
     <Fact>
@@ -76,12 +70,21 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Videos_form_clear_empties_its_four_fields_on_yes_only()
+        AssertFormClearAsksFirst("Button7", "NumL", "1", "IdL", "sm1", "NumR", "2", "IdR", "sm2")
+    End Sub
+
+    ''' <summary>Fills the fields, then clicks the form clear button: No keeps them all, Yes empties them.</summary>
+    Private Shared Sub AssertFormClearAsksFirst(button As String, ParamArray namesAndValues() As String)
         Using form As Form1 = Opened()
-            Type(form, "NumL", "1", "IdL", "sm1", "NumR", "2", "IdR", "sm2")
-            Click(form, "Button7", DialogResult.No)
-            Assert.Equal("sm2", Field(form, "IdR").Text)
-            Click(form, "Button7", DialogResult.Yes)
-            AssertEmpty(form, "NumL", "IdL", "NumR", "IdR")
+            Type(form, namesAndValues)
+            Click(form, button, DialogResult.No)
+            For i As Integer = 0 To namesAndValues.Length - 1 Step 2
+                Assert.Equal(namesAndValues(i + 1), Field(form, namesAndValues(i)).Text)
+            Next
+            Click(form, button, DialogResult.Yes)
+            For i As Integer = 0 To namesAndValues.Length - 1 Step 2
+                Assert.Equal("", Field(form, namesAndValues(i)).Text)
+            Next
         End Using
     End Sub
 End Class
