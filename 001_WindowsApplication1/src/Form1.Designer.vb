@@ -28,13 +28,13 @@ Partial Class Form1
         Me.Title = New System.Windows.Forms.TextBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
-        Me.Lank = New System.Windows.Forms.TextBox()
+        Me.Rank = New System.Windows.Forms.TextBox()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Id = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Points = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.PreLank = New System.Windows.Forms.TextBox()
+        Me.PreRank = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -84,13 +84,13 @@ Partial Class Form1
         Me.TabPage1.Controls.Add(Me.Title)
         Me.TabPage1.Controls.Add(Me.Button1)
         Me.TabPage1.Controls.Add(Me.Button3)
-        Me.TabPage1.Controls.Add(Me.Lank)
+        Me.TabPage1.Controls.Add(Me.Rank)
         Me.TabPage1.Controls.Add(Me.Button2)
         Me.TabPage1.Controls.Add(Me.Id)
         Me.TabPage1.Controls.Add(Me.Label7)
         Me.TabPage1.Controls.Add(Me.Points)
         Me.TabPage1.Controls.Add(Me.Label6)
-        Me.TabPage1.Controls.Add(Me.PreLank)
+        Me.TabPage1.Controls.Add(Me.PreRank)
         Me.TabPage1.Controls.Add(Me.Label3)
         Me.TabPage1.Controls.Add(Me.Label1)
         Me.TabPage1.Controls.Add(Me.Label2)
@@ -127,12 +127,12 @@ Partial Class Form1
         Me.Button3.Text = "テキストクリア"
         Me.Button3.UseVisualStyleBackColor = True
         '
-        'Lank
+        'Rank
         '
-        Me.Lank.Location = New System.Drawing.Point(85, 17)
-        Me.Lank.Name = "Lank"
-        Me.Lank.Size = New System.Drawing.Size(100, 19)
-        Me.Lank.TabIndex = 2
+        Me.Rank.Location = New System.Drawing.Point(85, 17)
+        Me.Rank.Name = "Rank"
+        Me.Rank.Size = New System.Drawing.Size(100, 19)
+        Me.Rank.TabIndex = 2
         '
         'Button2
         '
@@ -175,12 +175,12 @@ Partial Class Form1
         Me.Label6.TabIndex = 14
         Me.Label6.Text = "ポイント"
         '
-        'PreLank
+        'PreRank
         '
-        Me.PreLank.Location = New System.Drawing.Point(85, 117)
-        Me.PreLank.Name = "PreLank"
-        Me.PreLank.Size = New System.Drawing.Size(100, 19)
-        Me.PreLank.TabIndex = 8
+        Me.PreRank.Location = New System.Drawing.Point(85, 117)
+        Me.PreRank.Name = "PreRank"
+        Me.PreRank.Size = New System.Drawing.Size(100, 19)
+        Me.PreRank.TabIndex = 8
         '
         'Label3
         '
@@ -360,12 +360,12 @@ Partial Class Form1
     End Sub
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents HomeText As System.Windows.Forms.TextBox
-    Friend WithEvents Lank As System.Windows.Forms.TextBox
+    Friend WithEvents Rank As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents PreLank As System.Windows.Forms.TextBox
+    Friend WithEvents PreRank As System.Windows.Forms.TextBox
     Friend WithEvents Points As System.Windows.Forms.TextBox
     Friend WithEvents Title As System.Windows.Forms.TextBox
     Friend WithEvents Id As System.Windows.Forms.TextBox

@@ -14,11 +14,11 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         '変数代入
-        Dim Lank As String = Me.Lank.Text
+        Dim Rank As String = Me.Rank.Text
         Dim Title As String = Me.Title.Text
         Dim Id As String = Me.Id.Text
         Dim Pts As String = Me.Points.Text
-        Dim PreLank As String = Me.PreLank.Text
+        Dim PreRank As String = Me.PreRank.Text
         '動画IDの文字がちょっと多かったら、削る。サムネは_が入ってるけど違和感ないし。っていうか、このときにしか使わんし（；＾ω＾）
         Dim ThumbId As String = Me.Id.Text
 
@@ -31,8 +31,8 @@ Public Class Form1
 
         ' These three lines form one entry; the "~" cells join the cell above and ">" joins the
         ' next cell, so the columns must keep this order.
-        HomeText.Text += "|" + Lank + "|" + Pts + "|&image(http://tn-skr1.smilevideo.jp/smile?i=" + ThumbId + ")|動画名|>|>|" + Title + "|" + vbCrLf
-        HomeText.Text += "|~|~|~|前回順位|" + PreLank + "|動画ID|" + Id + "|" + vbCrLf
+        HomeText.Text += "|" + Rank + "|" + Pts + "|&image(http://tn-skr1.smilevideo.jp/smile?i=" + ThumbId + ")|動画名|>|>|" + Title + "|" + vbCrLf
+        HomeText.Text += "|~|~|~|前回順位|" + PreRank + "|動画ID|" + Id + "|" + vbCrLf
         HomeText.Text += "|~|~|~|備考|>|>||" + vbCrLf
 
         ' Inputs are emptied only after the rows are appended, and without asking, unlike Button5.
@@ -80,11 +80,11 @@ Public Class Form1
 
     End Sub
     Private Sub clearForm1()
-        Lank.Text = ""
+        Rank.Text = ""
         Title.Text = ""
         Id.Text = ""
         Points.Text = ""
-        PreLank.Text = ""
+        PreRank.Text = ""
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim btn As DialogResult = MessageBox.Show("フォームをクリアしますか？", "クリア", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)

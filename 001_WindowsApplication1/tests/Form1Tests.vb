@@ -24,10 +24,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub Ranking_appends_three_rows_and_empties_its_fields()
         Using form As Form1 = Opened()
-            Type(form, "Lank", "1", "Title", "題名", "Id", "sm123", "Points", "50", "PreLank", "2")
+            Type(form, "Rank", "1", "Title", "題名", "Id", "sm123", "Points", "50", "PreRank", "2")
             Click(form, "Button2")
             Assert.Equal(Rows, Field(form, "HomeText").Text)
-            AssertEmpty(form, "Lank", "Title", "Id", "Points", "PreLank")
+            AssertEmpty(form, "Rank", "Title", "Id", "Points", "PreRank")
         End Using
     End Sub
 
@@ -55,7 +55,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Ranking_form_clear_empties_its_five_fields_on_yes_only()
-        AssertFormClearAsksFirst("Button5", "Lank", "1", "Title", "題名", "Id", "sm123", "Points", "50", "PreLank", "2")
+        AssertFormClearAsksFirst("Button5", "Rank", "1", "Title", "題名", "Id", "sm123", "Points", "50", "PreRank", "2")
     End Sub
 
     <Fact>

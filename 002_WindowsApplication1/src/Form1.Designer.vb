@@ -25,12 +25,12 @@ Partial Class Form1
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.HomeText = New System.Windows.Forms.TextBox()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.Lank = New System.Windows.Forms.TextBox()
+        Me.Rank = New System.Windows.Forms.TextBox()
         Me.Id = New System.Windows.Forms.TextBox()
         Me.Title = New System.Windows.Forms.TextBox()
         Me.WatchTime = New System.Windows.Forms.TextBox()
         Me.Points = New System.Windows.Forms.TextBox()
-        Me.PreLank = New System.Windows.Forms.TextBox()
+        Me.PreRank = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -51,12 +51,12 @@ Partial Class Form1
         Me.Panel1.Controls.Add(Me.Label3)
         Me.Panel1.Controls.Add(Me.Label2)
         Me.Panel1.Controls.Add(Me.Label1)
-        Me.Panel1.Controls.Add(Me.PreLank)
+        Me.Panel1.Controls.Add(Me.PreRank)
         Me.Panel1.Controls.Add(Me.Points)
         Me.Panel1.Controls.Add(Me.WatchTime)
         Me.Panel1.Controls.Add(Me.Title)
         Me.Panel1.Controls.Add(Me.Id)
-        Me.Panel1.Controls.Add(Me.Lank)
+        Me.Panel1.Controls.Add(Me.Rank)
         Me.Panel1.Controls.Add(Me.Button1)
         Me.Panel1.Controls.Add(Me.HomeText)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
@@ -83,12 +83,12 @@ Partial Class Form1
         Me.Button1.Text = "ヘッダー"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'Lank
+        'Rank
         '
-        Me.Lank.Location = New System.Drawing.Point(101, 25)
-        Me.Lank.Name = "Lank"
-        Me.Lank.Size = New System.Drawing.Size(100, 19)
-        Me.Lank.TabIndex = 2
+        Me.Rank.Location = New System.Drawing.Point(101, 25)
+        Me.Rank.Name = "Rank"
+        Me.Rank.Size = New System.Drawing.Size(100, 19)
+        Me.Rank.TabIndex = 2
         '
         'Id
         '
@@ -118,12 +118,12 @@ Partial Class Form1
         Me.Points.Size = New System.Drawing.Size(100, 19)
         Me.Points.TabIndex = 7
         '
-        'PreLank
+        'PreRank
         '
-        Me.PreLank.Location = New System.Drawing.Point(101, 220)
-        Me.PreLank.Name = "PreLank"
-        Me.PreLank.Size = New System.Drawing.Size(100, 19)
-        Me.PreLank.TabIndex = 8
+        Me.PreRank.Location = New System.Drawing.Point(101, 220)
+        Me.PreRank.Name = "PreRank"
+        Me.PreRank.Size = New System.Drawing.Size(100, 19)
+        Me.PreRank.TabIndex = 8
         '
         'Label1
         '
@@ -203,13 +203,13 @@ Partial Class Form1
     End Sub
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents HomeText As System.Windows.Forms.TextBox
-    Friend WithEvents Lank As System.Windows.Forms.TextBox
+    Friend WithEvents Rank As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents PreLank As System.Windows.Forms.TextBox
+    Friend WithEvents PreRank As System.Windows.Forms.TextBox
     Friend WithEvents Points As System.Windows.Forms.TextBox
     Friend WithEvents WatchTime As System.Windows.Forms.TextBox
     Friend WithEvents Title As System.Windows.Forms.TextBox

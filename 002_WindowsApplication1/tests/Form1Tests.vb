@@ -26,13 +26,13 @@ Public Class Form1Tests
     ''' <summary>Enters one entry with this ID and sees its rows, with this ID in the image URL.</summary>
     Private Shared Sub AssertEntry(id As String, imageId As String)
         Using form As Form1 = Opened()
-            Type(form, "Lank", "1", "Title", "題名", "Id", id, "WatchTime", "3:00", "Points", "50", "PreLank", "2")
+            Type(form, "Rank", "1", "Title", "題名", "Id", id, "WatchTime", "3:00", "Points", "50", "PreRank", "2")
             Click(form, "Button2")
             Assert.Equal(
                 "|1|50|&image(http://tn-skr1.smilevideo.jp/smile?i=" & imageId & ")|動画名|>|>|題名|" & vbCrLf &
                 "|~|~|~|前回順位|2|動画ID|" & id & "|" & vbCrLf &
                 "|~|~|~|備考|>|>||" & vbCrLf, Field(form, "HomeText").Text)
-            AssertEmpty(form, "Lank", "Title", "Id", "WatchTime", "Points", "PreLank")
+            AssertEmpty(form, "Rank", "Title", "Id", "WatchTime", "Points", "PreRank")
         End Using
     End Sub
 End Class
