@@ -7,19 +7,18 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim rankText As String = Rank.Text
         Dim titleText As String = Title.Text
-        Dim vId As String = Id.Text
-        Dim watchTimeText As String = WatchTime.Text
+        Dim videoId As String = Id.Text
         Dim pointsText As String = Points.Text
         Dim preRankText As String = PreRank.Text
         ' Drops the first two characters ("ab123" gives "123") for the image URL only; IDs of two or
         ' fewer characters are used whole.
-        Dim baseId As String = vId
-        If baseId.Length > 2 Then baseId = baseId.Remove(0, 2)
+        Dim thumbId As String = videoId
+        If thumbId.Length > 2 Then thumbId = thumbId.Remove(0, 2)
 
-        HomeText.Text += "|" & rankText & "|" & pointsText & "|&image(http://tn-skr1.smilevideo.jp/smile?i=" & baseId & ")|動画名|>|>|" & titleText & "|" & vbCrLf
+        HomeText.Text += "|" & rankText & "|" & pointsText & "|&image(http://tn-skr1.smilevideo.jp/smile?i=" & thumbId & ")|動画名|>|>|" & titleText & "|" & vbCrLf
         ' The "~" cells merge with the row above, so these three rows must stay together and in
         ' order.
-        HomeText.Text += "|~|~|~|前回順位|" & preRankText & "|動画ID|" & vId & "|" & vbCrLf
+        HomeText.Text += "|~|~|~|前回順位|" & preRankText & "|動画ID|" & videoId & "|" & vbCrLf
         HomeText.Text += "|~|~|~|備考|>|>||" & vbCrLf
 
 
